@@ -1,0 +1,128 @@
+Imports System
+Imports System.IO
+Imports System.IO.Ports
+Imports System.Threading
+
+
+Partial Public Class main
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Runs adb.exe with cmd as its argument string and returns everything it wrote to standard
+    ''' output and standard error as text.
+    ''' </summary>
+    Function ADB_Send_Cmd(ByVal cmd As String) As Dos_Results
+        Dim cmdResult As Dos_Results
+        Dim startInfoADB As New System.Diagnostics.ProcessStartInfo
+        With startInfoADB
+            .FileName = "adb.exe"
+            .Arguments = cmd
+            ' Redirecting the standard streams requires UseShellExecute to be False.
+            .UseShellExecute = False
+            .CreateNoWindow = True
+            .RedirectStandardOutput = True
+            .RedirectStandardInput = True
+            .RedirectStandardError = True
+        End With
+        Dim procADB As Process
+        procADB = Process.Start(startInfoADB)
+        Dim myCom As StreamWriter = procADB.StandardInput
+        myCom.Write(vbCrLf)
+        Dim myArgVal As StreamReader
+        Dim myBtVal As Byte
+        Dim myPinCode As String
+        Dim myErrText As String
+        procADB.WaitForExit()
+        myPinCode = ""
+        myErrText = ""
+        'reading output
+        Dim myReadCmd As StreamReader = procADB.StandardOutput
+        myArgVal = procADB.StandardError
+        Dim stopReadout As Boolean = False
+        Do
+            Try
+                ' Read returns -1 at end of stream, and CByte(-1) throws OverflowException, which
+                ' is what ends this loop; a character above 255 would also end it early.
+                myBtVal = CByte(myReadCmd.Read())
+                myPinCode = myPinCode & Chr(myBtVal)
+            Catch ex As OverflowException
+                Console.WriteLine(ex.Message)
+                stopReadout = True
+            End Try
+        Loop While stopReadout = False
+
+        stopReadout = False
+        Do
+            Try
+                ' Same end-of-stream rule as the output loop: -1 overflows CByte and stops the
+                ' read.
+                myBtVal = CByte(myArgVal.Read())
+                myErrText = myErrText & Chr(myBtVal)
+            Catch ex As OverflowException
+                Console.WriteLine(ex.Message)
+                stopReadout = True
+            End Try
+        Loop While stopReadout = False
+
+
+        myReadCmd.Close()
+        myArgVal.Close()
+        procADB.Close()
+        cmdResult.Dos_Out = myPinCode
+        cmdResult.Dos_Err = myErrText
+        Return cmdResult
+    End Function
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim temp As String
+
+        Dim adb_req(10) As String 'define a list of adb commands for reading system settings.
+        ' The quotes keep the remote command and its argument together as one argument to adb
+        ' shell.
+        adb_req(0) = "shell " & Chr(34) & "getprop ro.product.device" & Chr(34)
+        adb_req(3) = "shell " & Chr(34) & "wmtenv get memtotal" & Chr(34)
+        adb_req(4) = "shell " & Chr(34) & "wmtenv get serialnum" & Chr(34)
+        Dim i As Integer
+        For i = 0 To 1
+            If Not (adb_req(i) = "") Then
+                Console.WriteLine("cmd= adb.exe " & adb_req(i))
+                Dos_Result = ADB_Send_Cmd(adb_req(i))
+            End If
+        Next
+
+        Dim resourceManager As New System.Resources.ResourceManager("WMTExplorer.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        temp = CStr(resourceManager.GetObject("wmt_list"))
+
+        Dim toggle As Integer = 0
+
+        wmt_nr = 0
+        wmt_list(wmt_nr) = ""
+
+
+        ' Each entry is sent only when its CR LF is reached, so text after the last line break is
+        ' never queried. For "ab" CR LF "cd" CR LF the queries are "wmtenv get ab" and then
+        ' "wmtenv get cd".
+        For i = 1 To temp.Length - 1
+
+            If toggle = 0 Then
+                If temp.Chars(i - 1) <> Chr(13) And temp.Chars(i) <> Chr(10) Then
+                    wmt_list(wmt_nr) = wmt_list(wmt_nr) & temp.Chars(i - 1)
+                Else 'send the previous request and prepare the next request
+                    ' This runs on the UI thread, so pumping messages between queries keeps the
+                    ' form responsive.
+                    Application.DoEvents()
+                    Dim str As String = "shell " & Chr(34) & "wmtenv get " & wmt_list(wmt_nr) & Chr(34)
+                    Console.WriteLine("cmd= adb.exe " & str)
+                    Console.WriteLine(ADB_Send_Cmd(str))
+                    Dos_Result = ADB_Send_Cmd(str)
+                    wmt_nr = wmt_nr + 1 'jump to next entry
+                    ' Setting toggle makes the next pass skip one position, so the LF of the pair
+                    ' just found is not added to the next entry.
+                    toggle = 1
+                End If
+            Else
+                toggle = 0
+            End If
+        Next
+    End Sub
+End Class
