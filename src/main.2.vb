@@ -90,11 +90,12 @@ Partial Public Class main
             End If
         Next
 
-        Dim resourceManager As New System.Resources.ResourceManager("WMTExplorer.Resources", System.Reflection.Assembly.GetExecutingAssembly())
+        Dim resourceManager As New System.Resources.ResourceManager("CubieIO.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         temp = CStr(resourceManager.GetObject("wmt_list"))
 
         Dim toggle As Integer = 0
 
+        ReDim wmt_list(temp.Length)
         wmt_nr = 0
         wmt_list(wmt_nr) = ""
 

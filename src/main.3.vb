@@ -32,6 +32,7 @@ Partial Public Class main
     '------------------------------------------------------------------------------------------------------------------
     Private Sub main_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         '------------------------------------------------------------------------------------------------------------------
+        adbProcess = New Process
         adbProcess.StartInfo.FileName = "adb.exe"
         ' Redirecting standard input or output requires UseShellExecute = False, otherwise
         ' Process.Start throws InvalidOperationException.
@@ -53,6 +54,7 @@ Partial Public Class main
         PB = 24 '(pb)
         PH = 167 '(ph)
         '------------------------------------------------------------------------------------------------------------------
+        ReDim Pins(100)
         For i = 0 To 100 'pins
             Pins(i) = New PIN
             Pins(i).IOVal = 0
@@ -324,9 +326,11 @@ Partial Public Class main
         '------------------------------------------------------------------------------------------------------------------
         n = 2
         Pins(n).idIO = PB + 19
+        Pins(n).idIOText = "PB19"
         Pins(n).IOType = "high"
         n = 3
         Pins(n).idIO = PB + 18
+        Pins(n).idIOText = "PB18"
         Pins(n).IOType = "high"
         '------------------------------------------------------------------------------------------------------------------
         n = 65 'HIGH
@@ -342,9 +346,11 @@ Partial Public Class main
         '------------------------------------------------------------------------------------------------------------------
         n = 10 'HIGH
         Pins(n).idIO = PH + 14
+        Pins(n).idIOText = "PH14"
         Pins(n).IOType = "high"
         n = 11 'HIGH
         Pins(n).idIO = PH + 15
+        Pins(n).idIOText = "PH15"
         Pins(n).IOType = "high"
     End Sub
     '------------------------------------------------------------------------------------------------------------------
