@@ -27,7 +27,11 @@ Partial Public Class main
         Dim procADB As Process
         procADB = Process.Start(startInfoADB)
         Dim myCom As StreamWriter = procADB.StandardInput
-        myCom.Write(vbCrLf)
+        Try
+            myCom.Write(vbCrLf)
+        Catch ex As IOException
+            Console.WriteLine(ex.Message)
+        End Try
         Dim myArgVal As StreamReader
         Dim myBtVal As Byte
         Dim myPinCode As String

@@ -62,6 +62,11 @@ Public Class MainTests
         Next
         Directory.Delete(board, True)
         WaitFor(Function() form.txt_Live.Text = "Device : Not Detected")
+        ' adb ends at once without a board, so a write to its input can fail: tick often to meet it.
+        form.Life.Interval = 1
+        Dim unpluggedUntil = DateTime.Now.AddSeconds(5)
+        WaitFor(Function() DateTime.Now > unpluggedUntil)
+        Assert.Equal("Device : Not Detected", form.txt_Live.Text)
         Assert.Equal(Color.Red, form.txt_Live.ForeColor)
         Assert.False(form.btn_PI11.Enabled)
         Assert.False(form.btn_PH15.Enabled)
