@@ -118,7 +118,7 @@ Partial Public Class main
                     Application.DoEvents()
                     Dim str As String = "shell " & Chr(34) & "wmtenv get " & wmt_list(wmt_nr) & Chr(34)
                     Console.WriteLine("cmd= adb.exe " & str)
-                    Console.WriteLine(ADB_Send_Cmd(str))
+                    Console.WriteLine(ADB_Send_Cmd(str).Dos_Out)
                     Dos_Result = ADB_Send_Cmd(str)
                     wmt_nr = wmt_nr + 1 'jump to next entry
                     ' Setting toggle makes the next pass skip one position, so the LF of the pair

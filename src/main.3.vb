@@ -2,7 +2,7 @@ Partial Public Class main
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Holds the standard output and error text of one adb command. Life_Tick only reads Dos_Out.
+    ''' Holds the standard output and error text of one adb command. Life_Tick and Button4_Click read only Dos_Out.
     ''' </summary>
     Structure Dos_Results
         Public Dos_Out As String

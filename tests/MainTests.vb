@@ -92,6 +92,8 @@ Public Class MainTests
         Dim output As New StringWriter()
         Dim standard = Console.Out
         Console.SetOut(output)
+        File.WriteAllText(Path.Combine(board, "wmtenv"), "NAME 512" & vbLf & "hwui.patch_mode 7" & vbLf &
+                          "hwui.patched_size 800x480" & vbLf & "hwui.render_dirty_regions true" & vbLf)
         Try
             form.Show()
             form.Button4.PerformClick()
@@ -100,8 +102,10 @@ Public Class MainTests
         End Try
         Dim text = output.ToString()
         Assert.Contains("cmd= adb.exe shell ""getprop ro.product.device""", text)
-        For Each entry In {"NAME 888", "hwui.patch_mode 2", "hwui.patched_size 1600x1000", "hwui.render_dirty_regions false"}
-            Assert.Contains("cmd= adb.exe shell ""wmtenv get " & entry & """", text)
+        For Each entry In {"NAME 888|512", "hwui.patch_mode 2|7", "hwui.patched_size 1600x1000|800x480", "hwui.render_dirty_regions false|true"}
+            Dim query = entry.Split("|"c)
+            Assert.Contains("cmd= adb.exe shell ""wmtenv get " & query(0) & """", text)
+            Assert.Contains(vbLf & query(1) & vbLf, text)
         Next
     End Sub
 End Class
