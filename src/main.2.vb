@@ -36,7 +36,6 @@ Partial Public Class main
         Dim myBtVal As Byte
         Dim myPinCode As String
         Dim myErrText As String
-        procADB.WaitForExit()
         myPinCode = ""
         myErrText = ""
         'reading output
@@ -68,7 +67,8 @@ Partial Public Class main
             End Try
         Loop While stopReadout = False
 
-
+        ' Waiting only after both streams are read keeps adb from blocking on a full pipe.
+        procADB.WaitForExit()
         myReadCmd.Close()
         myArgVal.Close()
         procADB.Close()
@@ -87,7 +87,7 @@ Partial Public Class main
         adb_req(3) = "shell " & Chr(34) & "wmtenv get memtotal" & Chr(34)
         adb_req(4) = "shell " & Chr(34) & "wmtenv get serialnum" & Chr(34)
         Dim i As Integer
-        For i = 0 To 1
+        For i = 0 To 4
             If Not (adb_req(i) = "") Then
                 Console.WriteLine("cmd= adb.exe " & adb_req(i))
                 Dos_Result = ADB_Send_Cmd(adb_req(i))

@@ -403,8 +403,8 @@ Partial Public Class main
         ' The device poll is paused so its adb call cannot run between the blocking calls and
         ' DoEvents below. It is turned back on after the value is written.
         Life.Enabled = False
-        ' Export and direction run only on the first click for a slot. IOInit is never reset in
-        ' this form, so later clicks only write the value until the program restarts.
+        ' Export and direction run only on the first click for a slot since the board was last
+        ' detected (Life_Tick clears IOInit when it goes). Later clicks only write the value.
         If Pins(pinval).IOInit = 0 Then
             InitIO(Pins(pinval).idIO, Pins(pinval).IOType)
             Pins(pinval).IOInit = 1
@@ -682,12 +682,13 @@ Partial Public Class main
         Else
             txt_Live.Text = "Device : Not Detected"
             txt_Live.ForeColor = Color.Red
-            ' When the board disappears, the buttons are disabled but each slot keeps its IOVal
-            ' and IOInit. On reconnection, clicks carry on from that remembered state without
-            ' exporting again.
+            ' When the board disappears, the buttons are disabled and each slot keeps its IOVal,
+            ' but IOInit is cleared: a board that restarted has lost its exports, so the next
+            ' click exports again.
             If lockLife = 1 Then
                 For i = 0 To 100
                     If Not Pins(i).idIOText = "" Then Controls("btn_" & Pins(i).idIOText).Enabled = False
+                    Pins(i).IOInit = 0
                 Next
                 lockLife = 0
             End If

@@ -107,5 +107,10 @@ Public Class MainTests
             Assert.Contains("cmd= adb.exe shell ""wmtenv get " & query(0) & """", text)
             Assert.Contains(vbLf & query(1) & vbLf, text)
         Next
+        ' An answer longer than the pipe holds: adb must not be left blocked while it is awaited.
+        File.AppendAllText(Path.Combine(board, "wmtenv"), "serialnum " & New String("7"c, 70000) & vbLf)
+        Dim serial = Task.Run(Function() form.ADB_Send_Cmd("shell ""wmtenv get serialnum"""))
+        Assert.True(serial.Wait(15000))
+        Assert.Equal(70001, serial.Result.Dos_Out.Length)
     End Sub
 End Class
