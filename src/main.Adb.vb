@@ -32,22 +32,22 @@ Partial Public Class main
         Catch ex As IOException
             Console.WriteLine(ex.Message)
         End Try
-        Dim myArgVal As StreamReader
+        Dim myReadErr As StreamReader
         Dim myBtVal As Byte
-        Dim myPinCode As String
+        Dim myOutText As String
         Dim myErrText As String
-        myPinCode = ""
+        myOutText = ""
         myErrText = ""
         'reading output
-        Dim myReadCmd As StreamReader = procADB.StandardOutput
-        myArgVal = procADB.StandardError
+        Dim myReadOut As StreamReader = procADB.StandardOutput
+        myReadErr = procADB.StandardError
         Dim stopReadout As Boolean = False
         Do
             Try
                 ' Read returns -1 at end of stream, and CByte(-1) throws OverflowException, which
                 ' is what ends this loop; a character above 255 would also end it early.
-                myBtVal = CByte(myReadCmd.Read())
-                myPinCode = myPinCode & Chr(myBtVal)
+                myBtVal = CByte(myReadOut.Read())
+                myOutText = myOutText & Chr(myBtVal)
             Catch ex As OverflowException
                 Console.WriteLine(ex.Message)
                 stopReadout = True
@@ -59,7 +59,7 @@ Partial Public Class main
             Try
                 ' Same end-of-stream rule as the output loop: -1 overflows CByte and stops the
                 ' read.
-                myBtVal = CByte(myArgVal.Read())
+                myBtVal = CByte(myReadErr.Read())
                 myErrText = myErrText & Chr(myBtVal)
             Catch ex As OverflowException
                 Console.WriteLine(ex.Message)
@@ -69,16 +69,16 @@ Partial Public Class main
 
         ' Waiting only after both streams are read keeps adb from blocking on a full pipe.
         procADB.WaitForExit()
-        myReadCmd.Close()
-        myArgVal.Close()
+        myReadOut.Close()
+        myReadErr.Close()
         procADB.Close()
-        cmdResult.Dos_Out = myPinCode
+        cmdResult.Dos_Out = myOutText
         cmdResult.Dos_Err = myErrText
         Return cmdResult
     End Function
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim temp As String
+        Dim wmt_text As String
 
         Dim adb_req(10) As String 'define a list of adb commands for reading system settings.
         ' The quotes keep the remote command and its argument together as one argument to adb
@@ -95,11 +95,11 @@ Partial Public Class main
         Next
 
         Dim resourceManager As New System.Resources.ResourceManager("CubieIO.Resources", System.Reflection.Assembly.GetExecutingAssembly())
-        temp = CStr(resourceManager.GetObject("wmt_list"))
+        wmt_text = CStr(resourceManager.GetObject("wmt_list"))
 
         Dim toggle As Integer = 0
 
-        ReDim wmt_list(temp.Length)
+        ReDim wmt_list(wmt_text.Length)
         wmt_nr = 0
         wmt_list(wmt_nr) = ""
 
@@ -107,11 +107,11 @@ Partial Public Class main
         ' Each entry is sent only when its CR LF is reached, so text after the last line break is
         ' never queried. For "ab" CR LF "cd" CR LF the queries are "wmtenv get ab" and then
         ' "wmtenv get cd".
-        For i = 1 To temp.Length - 1
+        For i = 1 To wmt_text.Length - 1
 
             If toggle = 0 Then
-                If temp.Chars(i - 1) <> Chr(13) And temp.Chars(i) <> Chr(10) Then
-                    wmt_list(wmt_nr) = wmt_list(wmt_nr) & temp.Chars(i - 1)
+                If wmt_text.Chars(i - 1) <> Chr(13) And wmt_text.Chars(i) <> Chr(10) Then
+                    wmt_list(wmt_nr) = wmt_list(wmt_nr) & wmt_text.Chars(i - 1)
                 Else 'send the previous request and prepare the next request
                     ' This runs on the UI thread, so pumping messages between queries keeps the
                     ' form responsive.
