@@ -83,9 +83,9 @@ Partial Public Class main
         Dim adb_req(10) As String 'define a list of adb commands for reading system settings.
         ' The quotes keep the remote command and its argument together as one argument to adb
         ' shell.
-        adb_req(0) = "shell " & Chr(34) & "getprop ro.product.device" & Chr(34)
-        adb_req(3) = "shell " & Chr(34) & "wmtenv get memtotal" & Chr(34)
-        adb_req(4) = "shell " & Chr(34) & "wmtenv get serialnum" & Chr(34)
+        adb_req(0) = "shell " & ControlChars.Quote & "getprop ro.product.device" & ControlChars.Quote
+        adb_req(3) = "shell " & ControlChars.Quote & "wmtenv get memtotal" & ControlChars.Quote
+        adb_req(4) = "shell " & ControlChars.Quote & "wmtenv get serialnum" & ControlChars.Quote
         Dim i As Integer
         For i = 0 To 4
             If Not (adb_req(i) = "") Then
@@ -110,13 +110,13 @@ Partial Public Class main
         For i = 1 To wmt_text.Length - 1
 
             If toggle = 0 Then
-                If wmt_text.Chars(i - 1) <> Chr(13) And wmt_text.Chars(i) <> Chr(10) Then
+                If wmt_text.Chars(i - 1) <> ControlChars.Cr And wmt_text.Chars(i) <> ControlChars.Lf Then
                     wmt_list(wmt_nr) = wmt_list(wmt_nr) & wmt_text.Chars(i - 1)
                 Else 'send the previous request and prepare the next request
                     ' This runs on the UI thread, so pumping messages between queries keeps the
                     ' form responsive.
                     Application.DoEvents()
-                    Dim str As String = "shell " & Chr(34) & "wmtenv get " & wmt_list(wmt_nr) & Chr(34)
+                    Dim str As String = "shell " & ControlChars.Quote & "wmtenv get " & wmt_list(wmt_nr) & ControlChars.Quote
                     Console.WriteLine("cmd= adb.exe " & str)
                     Console.WriteLine(ADB_Send_Cmd(str).Dos_Out)
                     Dos_Result = ADB_Send_Cmd(str)

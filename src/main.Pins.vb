@@ -371,7 +371,7 @@ Partial Public Class main
         '------------------------------------------------------------------------------------------------------------------
         ' Export Gpio
         '------------------------------------------------------------------------------------------------------------------
-        adbProcess.StartInfo.Arguments = "shell " & Chr(34) & "echo " & IO & " > /sys/class/gpio/export" & Chr(34) & ""
+        adbProcess.StartInfo.Arguments = "shell " & ControlChars.Quote & "echo " & IO & " > /sys/class/gpio/export" & ControlChars.Quote
         adbProcess.Start()
         ' Blocking until adb exits keeps the steps in order on the single shared Process object.
         ' The form does not respond while it waits.
@@ -382,7 +382,7 @@ Partial Public Class main
         '------------------------------------------------------------------------------------------------------------------
         ' Set Direction
         '------------------------------------------------------------------------------------------------------------------
-        adbProcess.StartInfo.Arguments = "shell " & Chr(34) & "echo '" & type & "' > /sys/class/gpio/gpio" & IO & "/direction" & Chr(34) & ""
+        adbProcess.StartInfo.Arguments = "shell " & ControlChars.Quote & "echo '" & type & "' > /sys/class/gpio/gpio" & IO & "/direction" & ControlChars.Quote
         adbProcess.Start()
         adbProcess.WaitForExit()
         Application.DoEvents()
@@ -392,7 +392,7 @@ Partial Public Class main
     Public Sub SetIO(ByVal IO As Integer, val As Integer)
         ' For example, SetIO(212, 1) sends: shell "echo 1 > /sys/class/gpio/gpio212/value".
         Dim c As String = "echo " & val & " > /sys/class/gpio/gpio" & IO & "/value"
-        adbProcess.StartInfo.Arguments = "shell " & Chr(34) & c & Chr(34) & ""
+        adbProcess.StartInfo.Arguments = "shell " & ControlChars.Quote & c & ControlChars.Quote
         adbProcess.Start()
         adbProcess.WaitForExit()
         Application.DoEvents()
@@ -663,7 +663,7 @@ Partial Public Class main
     Private Sub Life_Tick(sender As System.Object, e As System.EventArgs) Handles Life.Tick
         ' Any non-empty output of getprop ro.product.device counts as a connected board. An empty
         ' Dos_Out counts as not detected.
-        Dim Command As String = "shell " & Chr(34) & "getprop ro.product.device" & Chr(34)
+        Dim Command As String = "shell " & ControlChars.Quote & "getprop ro.product.device" & ControlChars.Quote
         Console.WriteLine("cmd= adb.exe " & Command)
         Dos_Result = ADB_Send_Cmd(Command)
         If Not Dos_Result.Dos_Out = "" Then
