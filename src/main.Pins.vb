@@ -39,7 +39,6 @@ Partial Public Class main
         adbProcess.StartInfo.UseShellExecute = False
         adbProcess.StartInfo.RedirectStandardInput = True
         adbProcess.StartInfo.RedirectStandardOutput = True
-        adbProcess.StartInfo.UseShellExecute = False
         ' Without this, every adb call in InitIO, SetIO and the device poll would open a console
         ' window.
         adbProcess.StartInfo.CreateNoWindow = True
